@@ -29,7 +29,7 @@ Partial Class Form1
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PuaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PauseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PreviousToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -56,7 +56,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackgroundImage = CType(resources.GetObject("MenuStrip1.BackgroundImage"), System.Drawing.Image)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.PlayToolStripMenuItem, Me.StopToolStripMenuItem, Me.PuaToolStripMenuItem, Me.PreviousToolStripMenuItem, Me.NextToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.PlayToolStripMenuItem, Me.StopToolStripMenuItem, Me.PauseToolStripMenuItem, Me.PreviousToolStripMenuItem, Me.NextToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1186, 24)
@@ -84,12 +84,12 @@ Partial Class Form1
         Me.StopToolStripMenuItem.Size = New System.Drawing.Size(59, 20)
         Me.StopToolStripMenuItem.Text = "Stop"
         '
-        'PuaToolStripMenuItem
+        'PauseToolStripMenuItem
         '
-        Me.PuaToolStripMenuItem.Image = Global.NorlaTra.My.Resources.Resources._1361613463_94071
-        Me.PuaToolStripMenuItem.Name = "PuaToolStripMenuItem"
-        Me.PuaToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
-        Me.PuaToolStripMenuItem.Text = "Pause"
+        Me.PauseToolStripMenuItem.Image = Global.NorlaTra.My.Resources.Resources._1361613463_94071
+        Me.PauseToolStripMenuItem.Name = "PauseToolStripMenuItem"
+        Me.PauseToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
+        Me.PauseToolStripMenuItem.Text = "Pause"
         '
         'PreviousToolStripMenuItem
         '
@@ -134,7 +134,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents PlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PuaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PauseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

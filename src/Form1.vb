@@ -9,7 +9,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub PuaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PuaToolStripMenuItem.Click
+    Private Sub PauseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PauseToolStripMenuItem.Click
         AxWindowsMediaPlayer1.Ctlcontrols.pause()
 
     End Sub

@@ -60,7 +60,7 @@ Public Class Form1Tests
     <Test>
     Public Sub PauseThenPlayResumes()
         Open("song.mp3", "x")
-        Assert.That(Click(form.PuaToolStripMenuItem), [Is].EqualTo("Paused: song.mp3 (1 of 1)"))
+        Assert.That(Click(form.PauseToolStripMenuItem), [Is].EqualTo("Paused: song.mp3 (1 of 1)"))
         Assert.That(Click(form.PlayToolStripMenuItem), [Is].EqualTo("Playing: song.mp3 (1 of 1)"))
     End Sub
 
@@ -68,7 +68,7 @@ Public Class Form1Tests
     Public Sub StopStopsAndPauseThenChangesNothing()
         Open("song.mp3", "x")
         Assert.That(Click(form.StopToolStripMenuItem), [Is].EqualTo("Stopped: song.mp3 (1 of 1)"))
-        Assert.That(Click(form.PuaToolStripMenuItem), [Is].EqualTo("Stopped: song.mp3 (1 of 1)"))
+        Assert.That(Click(form.PauseToolStripMenuItem), [Is].EqualTo("Stopped: song.mp3 (1 of 1)"))
     End Sub
 
     <Test>
@@ -81,7 +81,7 @@ Public Class Form1Tests
 
     <Test>
     Public Sub EndsOfTheListAndNothingLoadedChangeNothing()
-        For Each item In {form.PlayToolStripMenuItem, form.StopToolStripMenuItem, form.PuaToolStripMenuItem, form.PreviousToolStripMenuItem, form.NextToolStripMenuItem}
+        For Each item In {form.PlayToolStripMenuItem, form.StopToolStripMenuItem, form.PauseToolStripMenuItem, form.PreviousToolStripMenuItem, form.NextToolStripMenuItem}
             Assert.That(Click(item), [Is].Empty)
         Next
         OpenList()
